@@ -1,6 +1,6 @@
 Public Class Form1
     Private Sub b_calc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_calc.Click
-        Dim result As Integer = 0
+        Dim result As Long = 0
         Dim invalidValues As Boolean = False
         Dim zseresult As String = ""
 
@@ -23,7 +23,7 @@ Public Class Form1
         End If
 
         ' 1 % simple interest per day, e.g. 1000 over 10 days gives 1000/100*10 + 1000 = 1100.
-        result = CInt(((CDbl(t_money.Text) / 100) * (CDbl(t_days.Text))) + CDbl(t_money.Text))
+        result = CLng(((CDbl(t_money.Text) / 100) * (CDbl(t_days.Text))) + CDbl(t_money.Text))
         zseresult = "In " + t_days.Text + " Tagen hast du " + vbNewLine
         zseresult = zseresult + CStr(result) + " Goldmünzen auf deinem Konto."
         l_result.Text = zseresult

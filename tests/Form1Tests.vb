@@ -28,10 +28,12 @@ Public Class Form1Tests
         Return f
     End Function
 
-    <Fact>
-    Public Sub RechneShowsBalanceAfterSimpleInterest()
-        Using f = Calculate("1000", "10")
-            Assert.Equal("In 10 Tagen hast du " & vbNewLine & "1100 Goldmünzen auf deinem Konto.", f.l_result.Text)
+    <Theory>
+    <InlineData("1000", "10", "1100")>
+    <InlineData("35000", "10000000", "3500035000")>
+    Public Sub RechneShowsBalanceAfterSimpleInterest(money As String, days As String, balance As String)
+        Using f = Calculate(money, days)
+            Assert.Equal("In " & days & " Tagen hast du " & vbNewLine & balance & " Goldmünzen auf deinem Konto.", f.l_result.Text)
         End Using
     End Sub
 
