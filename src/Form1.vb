@@ -2,7 +2,7 @@ Public Class Form1
     Private Sub b_calc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_calc.Click
         Dim result As Long = 0
         Dim invalidValues As Boolean = False
-        Dim zseresult As String = ""
+        Dim resultText As String = ""
 
         If t_days.Text = "" OrElse Not IsNumeric(t_days.Text) Then
             invalidValues = True
@@ -24,8 +24,8 @@ Public Class Form1
 
         ' 1 % simple interest per day, e.g. 1000 over 10 days gives 1000/100*10 + 1000 = 1100.
         result = CLng(((CDbl(t_money.Text) / 100) * (CDbl(t_days.Text))) + CDbl(t_money.Text))
-        zseresult = "In " + t_days.Text + " Tagen hast du " + vbNewLine
-        zseresult = zseresult + CStr(result) + " Goldmünzen auf deinem Konto."
-        l_result.Text = zseresult
+        resultText = "In " + t_days.Text + " Tagen hast du " + vbNewLine
+        resultText = resultText + CStr(result) + " Goldmünzen auf deinem Konto."
+        l_result.Text = resultText
     End Sub
 End Class
