@@ -23,7 +23,7 @@ Public Class Form1
         End If
 
         ' 1 % simple interest per day, e.g. 1000 over 10 days gives 1000/100*10 + 1000 = 1100.
-        result = CLng(((CDbl(t_money.Text) / 100) * (CDbl(t_days.Text))) + CDbl(t_money.Text))
+        result = CLng((CDbl(t_money.Text) / 100) * CDbl(t_days.Text) + CDbl(t_money.Text))
         resultText = "In " + t_days.Text + " Tagen hast du " + vbNewLine
         resultText = resultText + CStr(result) + " Goldmünzen auf deinem Konto."
         l_result.Text = resultText
